@@ -1,5 +1,18 @@
 Public Class Form1
 
+    Dim PovelSDR, OdpovedTCP, FvfoSDR As String
+
+    ' Sends PovelSDR as one line to rigctld on this machine, on the port set in NumericUpDown1,
+    ' and keeps its reply line, newline included, in OdpovedTCP.
+    Private Sub SendHamLib()
+        Using Klient As New System.Net.Sockets.TcpClient("localhost", NumericUpDown1.Value)
+            Dim Zapis As New System.IO.StreamWriter(Klient.GetStream())
+            Zapis.Write(PovelSDR & vbLf)
+            Zapis.Flush()
+            OdpovedTCP = New System.IO.StreamReader(Klient.GetStream()).ReadLine() & vbLf
+        End Using
+    End Sub
+
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Appending "000" turns the kHz the user typed into Hz: 100000 becomes "F 100000000".
         PovelSDR = "F " & TextBox1.Text & "000"

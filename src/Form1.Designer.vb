@@ -28,9 +28,9 @@ Partial Class Form1
         Me.Button6 = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.AMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AM4KHzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AM5KHzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AM9KHzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AM4KHzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FM625KHzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FM10KHzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -109,28 +109,28 @@ Partial Class Form1
         '
         'AMToolStripMenuItem
         '
-        Me.AMToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AM5KHzToolStripMenuItem, Me.AM9KHzToolStripMenuItem, Me.AM4KHzToolStripMenuItem})
+        Me.AMToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AM4KHzToolStripMenuItem, Me.AM5KHzToolStripMenuItem, Me.AM9KHzToolStripMenuItem})
         Me.AMToolStripMenuItem.Name = "AMToolStripMenuItem"
         Me.AMToolStripMenuItem.Size = New System.Drawing.Size(44, 24)
         Me.AMToolStripMenuItem.Text = "AM"
-        '
-        'AM5KHzToolStripMenuItem
-        '
-        Me.AM5KHzToolStripMenuItem.Name = "AM5KHzToolStripMenuItem"
-        Me.AM5KHzToolStripMenuItem.Size = New System.Drawing.Size(142, 24)
-        Me.AM5KHzToolStripMenuItem.Text = "AM 4 kHz"
-        '
-        'AM9KHzToolStripMenuItem
-        '
-        Me.AM9KHzToolStripMenuItem.Name = "AM9KHzToolStripMenuItem"
-        Me.AM9KHzToolStripMenuItem.Size = New System.Drawing.Size(142, 24)
-        Me.AM9KHzToolStripMenuItem.Text = "AM 5 kHz"
         '
         'AM4KHzToolStripMenuItem
         '
         Me.AM4KHzToolStripMenuItem.Name = "AM4KHzToolStripMenuItem"
         Me.AM4KHzToolStripMenuItem.Size = New System.Drawing.Size(142, 24)
-        Me.AM4KHzToolStripMenuItem.Text = "AM 9 kHz"
+        Me.AM4KHzToolStripMenuItem.Text = "AM 4 kHz"
+        '
+        'AM5KHzToolStripMenuItem
+        '
+        Me.AM5KHzToolStripMenuItem.Name = "AM5KHzToolStripMenuItem"
+        Me.AM5KHzToolStripMenuItem.Size = New System.Drawing.Size(142, 24)
+        Me.AM5KHzToolStripMenuItem.Text = "AM 5 kHz"
+        '
+        'AM9KHzToolStripMenuItem
+        '
+        Me.AM9KHzToolStripMenuItem.Name = "AM9KHzToolStripMenuItem"
+        Me.AM9KHzToolStripMenuItem.Size = New System.Drawing.Size(142, 24)
+        Me.AM9KHzToolStripMenuItem.Text = "AM 9 kHz"
         '
         'FMToolStripMenuItem
         '
@@ -299,9 +299,9 @@ Partial Class Form1
     Friend WithEvents WFMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LSBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents USBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AM4KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AM5KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AM9KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AM4KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FM625KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FM10KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FM125KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

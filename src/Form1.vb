@@ -60,20 +60,17 @@ Public Class Form1
         SendHamLib()
     End Sub
 
-    Private Sub AM5KHzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AM5KHzToolStripMenuItem.Click
-        ' Sends 4000 Hz, which matches this item's menu text "AM 4 kHz".
+    Private Sub AM4KHzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AM4KHzToolStripMenuItem.Click
         PovelSDR = "M AM 4000"
         SendHamLib()
     End Sub
 
-    Private Sub AM9KHzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AM9KHzToolStripMenuItem.Click
-        ' Sends 5000 Hz, which matches this item's menu text "AM 5 kHz".
+    Private Sub AM5KHzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AM5KHzToolStripMenuItem.Click
         PovelSDR = "M AM 5000"
         SendHamLib()
     End Sub
 
-    Private Sub AM4KHzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AM4KHzToolStripMenuItem.Click
-        ' Sends 9000 Hz, which matches this item's menu text "AM 9 kHz".
+    Private Sub AM9KHzToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AM9KHzToolStripMenuItem.Click
         PovelSDR = "M AM 9000"
         SendHamLib()
     End Sub

@@ -46,8 +46,8 @@ Public Class Form1Tests
     Public Sub EachModeItemSetsItsModeAndPassband()
         Using Radio As New Rig(), Okno = Panel(Radio)
             Dim Items As New Dictionary(Of ToolStripMenuItem, String) From {
-                {Okno.AM5KHzToolStripMenuItem, "AM 4000"}, {Okno.AM9KHzToolStripMenuItem, "AM 5000"},
-                {Okno.AM4KHzToolStripMenuItem, "AM 9000"}, {Okno.FM625KHzToolStripMenuItem, "FM 6250"},
+                {Okno.AM4KHzToolStripMenuItem, "AM 4000"}, {Okno.AM5KHzToolStripMenuItem, "AM 5000"},
+                {Okno.AM9KHzToolStripMenuItem, "AM 9000"}, {Okno.FM625KHzToolStripMenuItem, "FM 6250"},
                 {Okno.FM10KHzToolStripMenuItem, "FM 10000"}, {Okno.FM125KHzToolStripMenuItem, "FM 12500"},
                 {Okno.FM15KHzToolStripMenuItem, "FM 15000"}, {Okno.WFM50KHzToolStripMenuItem, "WFM 50000"},
                 {Okno.WFM100KHzToolStripMenuItem, "WFM 100000"}, {Okno.WFM150KHzToolStripMenuItem, "WFM 150000"},

@@ -23,10 +23,8 @@ Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         PovelSDR = "f "
-        ' OdpovedTCP is read right after this call, so it must hold the reply to this "f " query.
         SendHamLib()
-        ' The reply's last character is dropped before parsing; an empty reply makes Substring
-        ' throw here.
+        ' The reply's last character, its newline, is dropped before parsing.
         FvfoSDR = OdpovedTCP.Substring(0, OdpovedTCP.Length - 1)
         ' Lengths 4 to 9 lose their last three digits, turning the Hz reply into the kHz shown in
         ' TextBox1: "145500000" becomes "145500". Other lengths are left as they are.
